@@ -139,7 +139,7 @@ Partial Class Form1
         Me.Linfo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Linfo.Location = New System.Drawing.Point(8, 150)
         Me.Linfo.Name = "Linfo"
-        Me.Linfo.Size = New System.Drawing.Size(233, 15)
+        Me.Linfo.Size = New System.Drawing.Size(233, 19)
         Me.Linfo.TabIndex = 4
         Me.Linfo.Text = "Created with VB.Net; .Net Framework 2.0"
         '
