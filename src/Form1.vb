@@ -108,6 +108,8 @@ Public Class Form1
             ' numbers directly.
             pars = ADwinSystem1.Pars.GetAsArray(FirstArrayIndex.One)
         Catch ex As ADwinSystemException
+            ' Polling ends here, so the timer opens no further box while this one is shown.
+            Timer1.Enabled = False
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 

@@ -60,6 +60,21 @@ Public Class Form1Tests
         Poll()
         Assert.Equal("3", f.TBmin.Text)
         Assert.Equal("42", f.TBmax.Text)
+
+        ' With the device gone, its error box opens once and the polling ends, not a box a tick.
+        IO.File.Delete(device)
+        Dim boxes As Integer = 0
+        Dim closer As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot f).ToList()
+                                        boxes += 1
+                                        box.Close()
+                                    Next
+                                End Sub
+        Poll()
+        closer.Dispose()
+        Assert.Equal(1, boxes)
+        Assert.False(f.Timer1.Enabled)
     End Sub
 
     <Fact> Public Sub StopEndsThePollingAndEnablesStart()
